@@ -138,7 +138,7 @@ Public Class ChallengeForm
         Dim rnd As New Random
         ' Random.Next excludes its upper bound, so 122 lets the last case, 121, be picked; a word
         ' added past 121 needs this bound raised.
-        num = rnd.Next(2, 122)
+        num = rnd.Next(1, 122)
 
         Select Case num
             Case 1
