@@ -26,6 +26,24 @@ Module Ui
         End Get
     End Property
 
+    Private ReadOnly ClueLabels As String() = {"lengthLabel", "startingLabel", "endingLabel", "containALabel", "containsELabel", "containsILabel", "containsOLabel", "containsULabel"}
+
+    ''' <summary>The clues as the screen shows them: length, first, last letter, then A E I O U.</summary>
+    Function CluesOn(screen As Form) As String
+        Return String.Join(" ", ClueLabels.Select(Function(name) screen.Controls(name).Text))
+    End Function
+
+    ''' <summary>The clues a word should give, in the order of CluesOn.</summary>
+    Function CluesOf(word As String) As String
+        Dim vowels = "AEIOU".Select(Function(v) CStr(word.ToUpperInvariant().IndexOf(v) >= 0))
+        Return String.Join(" ", {CStr(word.Length), CStr(word(0)), CStr(word(word.Length - 1))}.Concat(vowels))
+    End Function
+
+    ''' <summary>The words of the Word List screen that fit the clues on a screen, as a player would find them.</summary>
+    Function Candidates(screen As Form) As List(Of String)
+        Return Forms.WordListForm.wordListBox.Items.Cast(Of String)().Where(Function(w) CluesOf(w) = CluesOn(screen)).ToList()
+    End Function
+
     Sub Run(body As Action)
         Dim failure As Exception = Nothing
         Using done As New ManualResetEventSlim
