@@ -41,7 +41,8 @@ Module Ui
 
     ''' <summary>The words of the Word List screen that fit the clues on a screen, as a player would find them.</summary>
     Function Candidates(screen As Form) As List(Of String)
-        Return Forms.WordListForm.wordListBox.Items.Cast(Of String)().Where(Function(w) CluesOf(w) = CluesOn(screen)).ToList()
+        Dim shown = CluesOn(screen)
+        Return Forms.WordListForm.wordListBox.Items.Cast(Of String)().Where(Function(w) CluesOf(w) = shown).ToList()
     End Function
 
     Sub Run(body As Action)
