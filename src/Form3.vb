@@ -13,11 +13,13 @@ Public Class Form3
     Dim containsU As Boolean
 
     ''' <summary>
-    ''' Reset runs first so the previous round's flags, colour and labels are cleared before the new
-    ''' word is read. The box is emptied afterwards so the guessing player cannot see the word.
+    ''' An empty box leaves the round as it is. Otherwise Reset runs first so the previous round's
+    ''' flags, colour and labels are cleared before the new word is read. The box is emptied
+    ''' afterwards so the guessing player cannot see the word.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
+        If mainWordTextBox.Text = String.Empty Then Exit Sub
         Call Reset()
         word = mainWordTextBox.Text
         WordInformation()

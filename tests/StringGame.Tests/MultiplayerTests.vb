@@ -6,6 +6,8 @@ Public Class MultiplayerTests
                    Forms.MainMenuForm.Show()
                    Forms.MainMenuForm.multiButton.PerformClick()
                    Dim game = Forms.Form3
+                   game.Button3.PerformClick()
+                   Assert.Equal("Start", game.lengthLabel.Text)
                    game.mainWordTextBox.Text = "Apple"
                    game.Button3.PerformClick()
                    Assert.Equal("5 A e True True False False False", CluesOn(game))
