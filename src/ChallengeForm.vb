@@ -401,7 +401,7 @@ Public Class ChallengeForm
         Me.Hide()
         MainMenuForm.Show()
         ' NewGame runs after the form is hidden, leaving a fresh word and zero points on it, and
-        ' it also re-enables Timer1.
+        ' it also re-enables Timer1, whose ticks do nothing until the form is shown again.
         NewGame()
     End Sub
 
@@ -418,6 +418,7 @@ Public Class ChallengeForm
 
     'Timer that actives every second
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        If Not Visible Then Exit Sub
         ' The label reaches 0 on the 60th tick from 60, and GameOver fires on the tick after that,
         ' because the check comes before the decrement.
         If counter <= 0 Then

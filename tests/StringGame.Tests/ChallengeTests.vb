@@ -36,6 +36,9 @@ Public Class ChallengeTests
                    Assert.NotEmpty(Candidates(game))
 
                    game.Timer1.Interval = 1
+                   game.mainMenu.PerformClick()
+                   Assert.False(PumpUntil(Function() game.BackColor = Color.Red, 2))
+                   Forms.MainMenuForm.Button2.PerformClick()
                    Assert.True(PumpUntil(Function() Not game.guessTextBox.Visible, 10))
                    Assert.Equal("0", game.timerLabel.Text)
                    Assert.Equal(Color.Red, game.BackColor)
