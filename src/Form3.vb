@@ -32,7 +32,7 @@ Public Class Form3
         Call Reset()
 
         Dim strGen As New Random
-        num = strGen.Next(2, 11)
+        num = strGen.Next(1, 10)
 
         Select Case num
 
@@ -40,19 +40,19 @@ Public Class Form3
                 word = "Cat"
             Case 2
                 word = "Mouse"
-            Case 4
+            Case 3
                 word = "Dog"
-            Case 5
+            Case 4
                 word = "Xylophone"
-            Case 6
+            Case 5
                 word = "School"
-            Case 7
+            Case 6
                 word = "Airplane"
-            Case 8
+            Case 7
                 word = "Computer"
-            Case 9
+            Case 8
                 word = "House"
-            Case 10
+            Case 9
                 word = "Lion"
         End Select
 
@@ -183,7 +183,7 @@ Public Class Form3
 
     Private Sub guessButton_Click(sender As Object, e As EventArgs) Handles guessButton.Click
 
-        If guessTextBox.Text = word Then
+        If guessTextBox.Text = word And word <> String.Empty Then
 
             Correct()
 
