@@ -119,10 +119,11 @@ Public Class ChallengeForm
 
     'Shows the guessed word, writes a new word, adds a point and clears the guess box
     Sub Correct()
-        mainWordLabel.Text = word
-        ' NewWord calls Reset, which sets mainWordLabel back to "Guess!", replacing the word shown
-        ' on the line above.
+        Dim guessedWord As String = word
+        ' NewWord calls Reset, which sets mainWordLabel back to "Guess!", so the guessed word is
+        ' shown after it.
         NewWord()
+        mainWordLabel.Text = guessedWord
         ' The point is added after the new word is drawn; points is separate from Reset, so it
         ' survives across words and clears only in NewGame.
         points = points + 1

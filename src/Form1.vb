@@ -173,6 +173,8 @@ Public Class Form1
     ''' by itself.
     ''' </summary>
     Sub Correct()
+        ' A word already guessed scores once; the timer brings the next one.
+        If newWordTimer.Enabled Then Exit Sub
         'make background green to show the user they have the correct answer
         BackColor = Color.Green
 
