@@ -392,8 +392,7 @@ Public Class ChallengeForm
     End Sub
 
     'When the form is loaded set points to 0
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The handler name does not match the form, but Handles MyBase.Load is what attaches it.
+    Private Sub ChallengeForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         points = 0
     End Sub
 

@@ -162,8 +162,7 @@ Public Class Form3
         startingL = "Start"
         endingL = "Start"
         word = String.Empty
-        ' Nothing sets an Integer to 0.
-        num = Nothing
+        num = 0
 
         'reset label text
         mainWordLabel.Text = "Guess!"
